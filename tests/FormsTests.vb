@@ -60,7 +60,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub WrongOrEmptyPasscodeShowsTheMessageAndStaysLocked()
-        Dim loading = Start("1234")
+        Start("1234")
         Dim login = MyProject.Forms.Login
         For Each typed In {"4321", ""}
             login.TextBox1.Text = typed
@@ -96,7 +96,7 @@ Public Class FormsTests
         create.Button1.PerformClick()
         Assert.True(create.IsDisposed)
 
-        Dim loading = Start()
+        Start()
         Dim login = MyProject.Forms.Login
         Assert.True(login.Visible)
         login.TextBox1.Text = "new code"
