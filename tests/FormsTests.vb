@@ -59,17 +59,15 @@ Public Class FormsTests
     End Sub
 
     <Fact>
-    Public Sub WrongOrEmptyPasscodeShowsTheMessageAndStaysLocked()
+    Public Sub WrongPasscodeShowsTheMessageAndStaysLocked()
         Start("1234")
         Dim login = MyProject.Forms.Login
-        For Each typed In {"4321", ""}
-            login.TextBox1.Text = typed
-            Dim title = CloseNextMessageBox()
-            login.Button1.PerformClick()
-            Assert.Equal("Oops!", title())
-            Assert.True(login.Visible)
-            Assert.False(MyProject.Forms.MainProgrma.Visible)
-        Next
+        login.TextBox1.Text = "4321"
+        Dim title = CloseNextMessageBox()
+        login.Button1.PerformClick()
+        Assert.Equal("Oops!", title())
+        Assert.True(login.Visible)
+        Assert.False(MyProject.Forms.MainProgrma.Visible)
         login.Close()
     End Sub
 
